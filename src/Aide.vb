@@ -1,0 +1,3 @@
+Public Class Aide
+
+End Class
