@@ -49,8 +49,8 @@ Public Class NEcriture
 
         'Création des nouveaux fichiers.
         'Création du dossier
-        If Directory.Exists("C:\Users\marie\Desktop\Atelier écriture\" + Me.ComboBox1.Text) Then
-            Dim fichiers As String = "C:\Users\marie\Desktop\Atelier écriture\" + Me.ComboBox1.Text + "/" + Me.TextBox1.Text + ".docx"
+        If Directory.Exists("C:\Users\utilisateur\Desktop\Atelier écriture\" + Me.ComboBox1.Text) Then
+            Dim fichiers As String = "C:\Users\utilisateur\Desktop\Atelier écriture\" + Me.ComboBox1.Text + "/" + Me.TextBox1.Text + ".docx"
             File.CreateText(fichiers)
             Ecriture.Show()
             Me.Close()
@@ -59,14 +59,14 @@ Public Class NEcriture
             ' it.
             Dim combo As String = "C:\Prinerio\ComboBox\" + Me.ComboBox1.Text + ".txt"
             'Création des nouveaux dossiers.
-            Directory.CreateDirectory("C:\Users\marie\Desktop\Atelier écriture\" + Me.ComboBox1.Text)
+            Directory.CreateDirectory("C:\Users\utilisateur\Desktop\Atelier écriture\" + Me.ComboBox1.Text)
             File.CreateText(combo)
 
             Dim sw As New StreamWriter("C:\Prinerio\combo.txt")
             'Ajout du nouveau catégorie dans le ComboBox1.
             Me.ComboBox1.Items.Add(Me.ComboBox1.Text)
             'Création du nouveau texte.
-            Dim fichiers As String = "C:\Users\marie\Desktop\Atelier écriture\" + Me.ComboBox1.Text + "/" + Me.TextBox1.Text + ".docx"
+            Dim fichiers As String = "C:\Users\utilisateur\Desktop\Atelier écriture\" + Me.ComboBox1.Text + "/" + Me.TextBox1.Text + ".docx"
             File.CreateText(fichiers)
             Ecriture.Show()
             Me.Close()
