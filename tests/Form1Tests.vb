@@ -44,10 +44,13 @@ Public Class Form1Tests
     End Sub
 
     <Fact>
-    Public Sub Une_carte_vide_donne_un_avertissement()
+    Public Sub Une_carte_vide_donne_un_avertissement_et_n_efface_rien()
+        ' The card's top folder is empty: a photo in a subfolder is not counted, so it stays.
+        Directory.CreateDirectory(Carte & "/Vieux")
+        File.WriteAllText(Carte & "/Vieux/DSC00003.JPG", "3")
         Repondre("OK")
         Lancer("Button13")
         Assert.Equal({"Il n'y a pas de photo dans l'apareil"}, Messages)
-        Assert.True(Directory.Exists(Carte))
+        Assert.True(File.Exists(Carte & "/Vieux/DSC00003.JPG"))
     End Sub
 End Class
