@@ -3,8 +3,8 @@ Public Class Ecriture
     Private Sub Form1_Load(sender As Object, e As System.EventArgs) Handles Me.Load
         ImageList1.ImageSize = New Size(20, 20)
         Dim icon As System.Drawing.Icon
-        ' The icon is added only when Resultats.txt exists in the working directory.
-        If System.IO.File.Exists("Resultats.txt") Then
+        ' The icon is added only when the results file that it is taken from exists.
+        If System.IO.File.Exists("C:\SITE_ANGLET\20170331_ANGLET\20170331_ANGLET_Resultats.txt") Then
             icon = System.Drawing.Icon.ExtractAssociatedIcon("C:\SITE_ANGLET\20170331_ANGLET\20170331_ANGLET_Resultats.txt")
             ImageList1.Images.Add(icon)
         End If
@@ -48,9 +48,8 @@ Public Class Ecriture
 
     Private Sub PopulateFiles(tn As TreeNode, folder As String)
         For Each file As String In Directory.EnumerateFiles(folder, "*.*")
-            ' The test is case-sensitive and checks the whole path, so a folder named with TIF
-            ' also gives index 2.
-            If file.Contains("TIF") Then
+            ' Only the extension is tested, in any case: .tif and .TIFF give index 2.
+            If UCase(Path.GetExtension(file)).StartsWith(".TIF") Then
                 tn.Nodes.Add("", Path.GetFileName(file), 2)
                 'imageIndex NOT pour lui avec selectedImageIndex == extensions fichier
             Else
@@ -61,12 +60,14 @@ Public Class Ecriture
     End Sub
 
     Private Sub Ouvrir_Click(sender As System.Object, e As System.EventArgs) Handles Ouvrir.Click
+        ' Nothing is opened without a selection, nor for the root or a first-level folder.
+        If TreeView1.SelectedNode Is Nothing OrElse TreeView1.SelectedNode.Level < 2 Then Exit Sub
         ' The root node's text is the folder path itself, so this branch is a file directly inside
-        ' a first-level folder; the other branch rebuilds one more folder level.
+        ' a first-level folder; the other branch rebuilds every folder level below the root.
         If TreeView1.SelectedNode.Parent.Parent.Text = "C:\Users\utilisateur\Desktop\Atelier écriture\" Then
             System.Diagnostics.Process.Start("C:\Users\utilisateur\Desktop\Atelier écriture\" + TreeView1.SelectedNode.Parent.Text + "\" + TreeView1.SelectedNode.Text)
         Else
-            Dim TEXT1 As String = "C:\Users\utilisateur\Desktop\Atelier écriture\" + TreeView1.SelectedNode.Parent.Parent.Text + "\" + TreeView1.SelectedNode.Parent.Text + "\" + TreeView1.SelectedNode.Text
+            Dim TEXT1 As String = "C:\Users\utilisateur\Desktop\Atelier écriture\" + TreeView1.SelectedNode.FullPath.Substring(TreeView1.Nodes(0).Text.Length + 1)
             System.Diagnostics.Process.Start(TEXT1)
         End If
     End Sub

@@ -21,6 +21,26 @@ Public Class EcritureTests
     End Sub
 
     <Fact>
+    Public Sub L_arbre_s_ouvre_aussi_avec_un_Resultats_txt_dans_le_dossier_de_travail()
+        File.WriteAllText("Resultats.txt", "")
+        Lancer("Button8")
+        Assert.Equal(Atelier, CType(Ouverte(Of Ecriture)().Controls("TreeView1"), TreeView).Nodes(0).Text)
+    End Sub
+
+    <Fact>
+    Public Sub Ouvrir_sans_texte_choisi_ne_fait_rien()
+        ' Nothing, the root, then a first-level folder: none of them is a text.
+        Lancer("Button8")
+        Dim ecriture = Ouverte(Of Ecriture)()
+        Dim arbre = CType(ecriture.Controls("TreeView1"), TreeView)
+        For Each noeud In {Nothing, arbre.Nodes(0), arbre.Nodes(0).Nodes(0)}
+            arbre.SelectedNode = noeud
+            Cliquer(ecriture, "Ouvrir")
+        Next
+        Assert.True(ecriture.Visible)
+    End Sub
+
+    <Fact>
     Public Sub Retour_montre_Form1_et_ferme_Ecriture()
         Lancer("Button8").Hide()
         Dim ecriture = Ouverte(Of Ecriture)()
