@@ -60,6 +60,10 @@ Public Class Form1
     End Sub
 
     Private Sub Button13_Click(sender As Object, e As EventArgs) Handles Button13.Click
+        If Not System.IO.Directory.Exists("G:\DCIM\101MSDCF\") Then
+            MsgBox("Il n'y a pas de photo dans l'apareil", MsgBoxStyle.Exclamation)
+            Exit Sub
+        End If
         ' The third argument overwrites files of the same name already in the sorting folder.
         My.Computer.FileSystem.CopyDirectory("G:\DCIM\101MSDCF\", "C:\Users\martine\OneDrive\Images\A classer", True)
         Dim G = My.Computer.FileSystem.GetFiles("G:\DCIM\101MSDCF\")

@@ -53,4 +53,12 @@ Public Class Form1Tests
         Assert.Equal({"Il n'y a pas de photo dans l'apareil"}, Messages)
         Assert.True(File.Exists(Carte & "/Vieux/DSC00003.JPG"))
     End Sub
+
+    <Fact>
+    Public Sub Sans_carte_le_transfert_donne_l_avertissement()
+        Directory.Delete(Carte)
+        Repondre("OK")
+        Lancer("Button13")
+        Assert.Equal({"Il n'y a pas de photo dans l'apareil"}, Messages)
+    End Sub
 End Class
