@@ -51,7 +51,7 @@ Public Class NEcriture
         'Création du dossier
         If Directory.Exists("C:\Users\utilisateur\Desktop\Atelier écriture\" + Me.ComboBox1.Text) Then
             Dim fichiers As String = "C:\Users\utilisateur\Desktop\Atelier écriture\" + Me.ComboBox1.Text + "/" + Me.TextBox1.Text + ".docx"
-            File.CreateText(fichiers)
+            File.CreateText(fichiers).Close()
             Ecriture.Show()
             Me.Close()
         Else
@@ -60,14 +60,16 @@ Public Class NEcriture
             Dim combo As String = "C:\Prinerio\ComboBox\" + Me.ComboBox1.Text + ".txt"
             'Création des nouveaux dossiers.
             Directory.CreateDirectory("C:\Users\utilisateur\Desktop\Atelier écriture\" + Me.ComboBox1.Text)
-            File.CreateText(combo)
+            ' A built-in or already saved category gets no second file.
+            If Not Me.ComboBox1.Items.Contains(Me.ComboBox1.Text) Then File.CreateText(combo).Close()
 
             Dim sw As New StreamWriter("C:\Prinerio\combo.txt")
+            sw.Close()
             'Ajout du nouveau catégorie dans le ComboBox1.
             Me.ComboBox1.Items.Add(Me.ComboBox1.Text)
             'Création du nouveau texte.
             Dim fichiers As String = "C:\Users\utilisateur\Desktop\Atelier écriture\" + Me.ComboBox1.Text + "/" + Me.TextBox1.Text + ".docx"
-            File.CreateText(fichiers)
+            File.CreateText(fichiers).Close()
             Ecriture.Show()
             Me.Close()
         End If
