@@ -1,6 +1,6 @@
 Imports System.IO
 Public Class Ecriture
-    Private Sub Form1_Load(sender As Object, e As System.EventArgs) Handles Me.Load
+    Private Sub Ecriture_Load(sender As Object, e As System.EventArgs) Handles Me.Load
         ImageList1.ImageSize = New Size(20, 20)
         Dim icon As System.Drawing.Icon
         ' The icon is added only when the results file that it is taken from exists.
@@ -9,8 +9,7 @@ Public Class Ecriture
             ImageList1.Images.Add(icon)
         End If
         TreeView1.ImageList = ImageList1
-        Dim fullPath As String = String.Empty
-        fullPath = "C:\Users\utilisateur\Desktop\Atelier écriture\"
+        Dim fullPath As String = "C:\Users\utilisateur\Desktop\Atelier écriture\"
         ' Any error, such as a missing folder, is swallowed and keeps the nodes already added.
         Try
             Dim tnRoot As New TreeNode(fullPath)
@@ -67,8 +66,7 @@ Public Class Ecriture
         If TreeView1.SelectedNode.Parent.Parent.Text = "C:\Users\utilisateur\Desktop\Atelier écriture\" Then
             System.Diagnostics.Process.Start("C:\Users\utilisateur\Desktop\Atelier écriture\" + TreeView1.SelectedNode.Parent.Text + "\" + TreeView1.SelectedNode.Text)
         Else
-            Dim TEXT1 As String = "C:\Users\utilisateur\Desktop\Atelier écriture\" + TreeView1.SelectedNode.FullPath.Substring(TreeView1.Nodes(0).Text.Length + 1)
-            System.Diagnostics.Process.Start(TEXT1)
+            System.Diagnostics.Process.Start("C:\Users\utilisateur\Desktop\Atelier écriture\" + TreeView1.SelectedNode.FullPath.Substring(TreeView1.Nodes(0).Text.Length + 1))
         End If
     End Sub
 
