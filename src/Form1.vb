@@ -4,7 +4,7 @@ Public Class Form1
     ''' <summary>
     ''' Opens a desktop shortcut, which Windows resolves to its target.
     ''' </summary>
-    Private Sub Button1_Click_1(sender As Object, e As EventArgs) Handles Button1.Click
+    Private Sub Button1_Click(sender As Object, e As EventArgs) Handles Button1.Click
         Process.Start("C:\Users\martine\Desktop\Crédit Mutuel.lnk")
 
     End Sub
@@ -67,12 +67,9 @@ Public Class Form1
         ' The third argument overwrites files of the same name already in the sorting folder.
         My.Computer.FileSystem.CopyDirectory("G:\DCIM\101MSDCF\", "C:\Users\martine\OneDrive\Images\A classer", True)
         Dim G = My.Computer.FileSystem.GetFiles("G:\DCIM\101MSDCF\")
-        Dim c = My.Computer.FileSystem.GetFiles("C:\Users\martine\OneDrive\Images\A classer")
         Dim i As Integer
-        Dim n = c.Count
-        Dim F As String
 
-        Dim b As String
+        Dim reponse As MsgBoxResult
 
         ' G lists only the top folder of the card; when it is empty nothing is deleted and the
         ' warning below is shown.
@@ -95,9 +92,9 @@ Public Class Form1
 
                     Dim d = My.Computer.FileSystem.GetFiles("G:\DCIM\101MSDCF\")
                     If d.Count = 0 Then
-                        b = MsgBox("Le transfert est terminer voulez vous être rediriger vers A Classer", MsgBoxStyle.YesNo)
+                        reponse = MsgBox("Le transfert est terminer voulez vous être rediriger vers A Classer", MsgBoxStyle.YesNo)
                         i = 1
-                        If b = vbYes Then
+                        If reponse = vbYes Then
                             Process.Start("C:\Users\martine\OneDrive\Images\A classer")
 
                         End If
