@@ -17,12 +17,12 @@ Public Class NEcriture
         'Retourne les info dans le tableau fileinfo au format string.
         Dim fileinfovalue() As String = System.IO.Directory.GetFiles(dirinfo)
         'Donne la longueur des informations dans le dossier dirinfo.
-        colengthinfo = System.IO.Directory.GetFiles(dirinfo).Length
+        colengthinfo = fileinfovalue.Length
 
         'Ajoute toutes les valeurs d'un dossier dans la ComboBox1.
         For itrinfo = 0 To colengthinfo - 1
 
-            Dim infovar, infotrans, copylinfotrans As String
+            Dim infovar, infotrans, categorie As String
             Dim linfotrans As Integer
             infovar = fileinfovalue(itrinfo)
 
@@ -33,8 +33,8 @@ Public Class NEcriture
             linfotrans = infotrans.Length
             ' Drops the last four characters, so "Rime.txt" becomes "Rime"; this assumes a dot
             ' plus three-letter extension.
-            copylinfotrans = infotrans.Remove(linfotrans - 4, 4)
-            Me.ComboBox1.Items.Add(copylinfotrans)
+            categorie = infotrans.Remove(linfotrans - 4, 4)
+            Me.ComboBox1.Items.Add(categorie)
 
         Next itrinfo
 
